@@ -1,0 +1,566 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class libraryDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class tbl_book1DataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property b_isbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnb_isbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property b_titleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnb_title
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property b_groupColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnb_group
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property b_printColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnb_print
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property b_moalefColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnb_moalef
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property b_pageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnb_page
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property b_totalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnb_total
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As tbl_book1Row
+            Get
+                Return CType(Me.Rows(index),tbl_book1Row)
+            End Get
+        End Property
+        
+        Public Event tbl_book1RowChanging As tbl_book1RowChangeEventHandler
+        
+        Public Event tbl_book1RowChanged As tbl_book1RowChangeEventHandler
+        
+        Public Event tbl_book1RowDeleting As tbl_book1RowChangeEventHandler
+        
+        Public Event tbl_book1RowDeleted As tbl_book1RowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub Addtbl_book1Row(ByVal row As tbl_book1Row)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function Addtbl_book1Row(ByVal b_isbn As String, ByVal b_title As String, ByVal b_group As String, ByVal b_print As String, ByVal b_moalef As String, ByVal b_page As Integer, ByVal b_total As Integer) As tbl_book1Row
+            Dim rowtbl_book1Row As tbl_book1Row = CType(Me.NewRow,tbl_book1Row)
+            Dim columnValuesArray(6) As Object
+            columnValuesArray(0) = b_isbn
+            columnValuesArray(1) = b_title
+            columnValuesArray(2) = b_group
+            columnValuesArray(3) = b_print
+            columnValuesArray(4) = b_moalef
+            columnValuesArray(5) = b_page
+            columnValuesArray(6) = b_total
+            rowtbl_book1Row.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtbl_book1Row)
+            Return rowtbl_book1Row
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByb_isbn(ByVal b_isbn As String) As tbl_book1Row
+            Return CType(Me.Rows.Find(New Object() {b_isbn}),tbl_book1Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tbl_book1DataTable = CType(MyBase.Clone,tbl_book1DataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tbl_book1DataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnb_isbn = MyBase.Columns("b_isbn")
+            Me.columnb_title = MyBase.Columns("b_title")
+            Me.columnb_group = MyBase.Columns("b_group")
+            Me.columnb_print = MyBase.Columns("b_print")
+            Me.columnb_moalef = MyBase.Columns("b_moalef")
+            Me.columnb_page = MyBase.Columns("b_page")
+            Me.columnb_total = MyBase.Columns("b_total")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnb_isbn = New Global.System.Data.DataColumn("b_isbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnb_isbn)
+            Me.columnb_title = New Global.System.Data.DataColumn("b_title", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnb_title)
+            Me.columnb_group = New Global.System.Data.DataColumn("b_group", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnb_group)
+            Me.columnb_print = New Global.System.Data.DataColumn("b_print", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnb_print)
+            Me.columnb_moalef = New Global.System.Data.DataColumn("b_moalef", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnb_moalef)
+            Me.columnb_page = New Global.System.Data.DataColumn("b_page", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnb_page)
+            Me.columnb_total = New Global.System.Data.DataColumn("b_total", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnb_total)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnb_isbn}, true))
+            Me.columnb_isbn.AllowDBNull = false
+            Me.columnb_isbn.Unique = true
+            Me.columnb_isbn.MaxLength = 50
+            Me.columnb_title.MaxLength = 50
+            Me.columnb_group.MaxLength = 50
+            Me.columnb_print.MaxLength = 50
+            Me.columnb_moalef.MaxLength = 50
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Newtbl_book1Row() As tbl_book1Row
+            Return CType(Me.NewRow,tbl_book1Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tbl_book1Row(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tbl_book1Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.tbl_book1RowChangedEvent) Is Nothing) Then
+                RaiseEvent tbl_book1RowChanged(Me, New tbl_book1RowChangeEvent(CType(e.Row,tbl_book1Row), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.tbl_book1RowChangingEvent) Is Nothing) Then
+                RaiseEvent tbl_book1RowChanging(Me, New tbl_book1RowChangeEvent(CType(e.Row,tbl_book1Row), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.tbl_book1RowDeletedEvent) Is Nothing) Then
+                RaiseEvent tbl_book1RowDeleted(Me, New tbl_book1RowChangeEvent(CType(e.Row,tbl_book1Row), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.tbl_book1RowDeletingEvent) Is Nothing) Then
+                RaiseEvent tbl_book1RowDeleting(Me, New tbl_book1RowChangeEvent(CType(e.Row,tbl_book1Row), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Removetbl_book1Row(ByVal row As tbl_book1Row)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As libraryDataSet = New libraryDataSet
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "tbl_book1DataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class tbl_book2DataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnb_isbn As Global.System.Data.DataColumn
+        
+        Private columnb_title As Global.System.Data.DataColumn
+        
+        Private columnb_group As Global.System.Data.DataColumn
+        
+        Private columnb_print As Global.System.Data.DataColumn
+        
+        Private columnb_moalef As Global.System.Data.DataColumn
+        
+        Private columnb_page As Global.System.Data.DataColumn
+        
+        Private columnb_total As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tbl_book2"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property b_isbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnb_isbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property b_titleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnb_title
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property b_groupColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnb_group
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property b_printColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnb_print
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property b_moalefColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnb_moalef
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property b_pageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnb_page
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property b_totalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnb_total
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As tbl_book2Row
+            Get
+                Return CType(Me.Rows(index),tbl_book2Row)
+            End Get
+        End Property
+        
+        Public Event tbl_book2RowChanging As tbl_book2RowChangeEventHandler
+        
+        Public Event tbl_book2RowChanged As tbl_book2RowChangeEventHandler
+        
+        Public Event tbl_book2RowDeleting As tbl_book2RowChangeEventHandler
+        
+        Public Event tbl_book2RowDeleted As tbl_book2RowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub Addtbl_book2Row(ByVal row As tbl_book2Row)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function Addtbl_book2Row(ByVal b_isbn As String, ByVal b_title As String, ByVal b_group As String, ByVal b_print As String, ByVal b_moalef As String, ByVal b_page As Integer, ByVal b_total As Integer) As tbl_book2Row
+            Dim rowtbl_book2Row As tbl_book2Row = CType(Me.NewRow,tbl_book2Row)
+            Dim columnValuesArray(6) As Object
+            columnValuesArray(0) = b_isbn
+            columnValuesArray(1) = b_title
+            columnValuesArray(2) = b_group
+            columnValuesArray(3) = b_print
+            columnValuesArray(4) = b_moalef
+            columnValuesArray(5) = b_page
+            columnValuesArray(6) = b_total
+            rowtbl_book2Row.ItemArray = columnValuesArray
+            Me.Rows.Add(rowtbl_book2Row)
+            Return rowtbl_book2Row
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByb_isbn(ByVal b_isbn As String) As tbl_book2Row
+            Return CType(Me.Rows.Find(New Object() {b_isbn}),tbl_book2Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tbl_book2DataTable = CType(MyBase.Clone,tbl_book2DataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tbl_book2DataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnb_isbn = MyBase.Columns("b_isbn")
+            Me.columnb_title = MyBase.Columns("b_title")
+            Me.columnb_group = MyBase.Columns("b_group")
+            Me.columnb_print = MyBase.Columns("b_print")
+            Me.columnb_moalef = MyBase.Columns("b_moalef")
+            Me.columnb_page = MyBase.Columns("b_page")
+            Me.columnb_total = MyBase.Columns("b_total")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnb_isbn = New Global.System.Data.DataColumn("b_isbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnb_isbn)
+            Me.columnb_title = New Global.System.Data.DataColumn("b_title", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnb_title)
+            Me.columnb_group = New Global.System.Data.DataColumn("b_group", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnb_group)
+            Me.columnb_print = New Global.System.Data.DataColumn("b_print", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnb_print)
+            Me.columnb_moalef = New Global.System.Data.DataColumn("b_moalef", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnb_moalef)
+            Me.columnb_page = New Global.System.Data.DataColumn("b_page", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnb_page)
+            Me.columnb_total = New Global.System.Data.DataColumn("b_total", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnb_total)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnb_isbn}, true))
+            Me.columnb_isbn.AllowDBNull = false
+            Me.columnb_isbn.Unique = true
+            Me.columnb_isbn.MaxLength = 50
+            Me.columnb_title.MaxLength = 50
+            Me.columnb_group.MaxLength = 50
+            Me.columnb_print.MaxLength = 50
+            Me.columnb_moalef.MaxLength = 50
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Newtbl_book2Row() As tbl_book2Row
+            Return CType(Me.NewRow,tbl_book2Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tbl_book2Row(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tbl_book2Row)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.tbl_book2RowChangedEvent) Is Nothing) Then
+                RaiseEvent tbl_book2RowChanged(Me, New tbl_book2RowChangeEvent(CType(e.Row,tbl_book2Row), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.tbl_book2RowChangingEvent) Is Nothing) Then
+                RaiseEvent tbl_book2RowChanging(Me, New tbl_book2RowChangeEvent(CType(e.Row,tbl_book2Row), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.tbl_book2RowDeletedEvent) Is Nothing) Then
+                RaiseEvent tbl_book2RowDeleted(Me, New tbl_book2RowChangeEvent(CType(e.Row,tbl_book2Row), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.tbl_book2RowDeletingEvent) Is Nothing) Then
+                RaiseEvent tbl_book2RowDeleting(Me, New tbl_book2RowChangeEvent(CType(e.Row,tbl_book2Row), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Removetbl_book2Row(ByVal row As tbl_book2Row)
+            Me.Rows.Remove(row)
+        End Sub
+        
+    End Class
+    
+End Class
